@@ -1,0 +1,7 @@
+using System.Windows;
+
+namespace ScreenTest;
+
+public partial class App : Application {
+
+}
