@@ -2,23 +2,15 @@ Namespace ScreenTest
 Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim h As Integer
-        Dim w As Integer
-
         ' Primary monitor only, whichever monitor this form is on.
-        w = Screen.PrimaryScreen.Bounds.Width
-        h = Screen.PrimaryScreen.Bounds.Height
         Me.Label1.Text = "Бита за пиксел: " + My.Computer.Screen.BitsPerPixel.ToString
-        Me.Label2.Text = "Резолюция на екрана: " & w & " X " & h
+        Me.Label2.Text = "Резолюция на екрана: " & Screen.PrimaryScreen.Bounds.Width & " X " & Screen.PrimaryScreen.Bounds.Height
 
 
     End Sub
 
     Private Sub btnTest1_Click(sender As Object, e As EventArgs) Handles btnTest1.Click
-        Dim DialogResult As DialogResult
-
-        DialogResult = ColorDialog1.ShowDialog()
-        If DialogResult = DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
             Form2.Show()
             Form2.BringToFront()
             ' Set after Show, because Show runs Form2_Load, which overwrites BackColor.
@@ -41,10 +33,7 @@ Public Class Form1
         ' From here on, runtime errors such as a failed link launch are skipped.
         On Error Resume Next
 
-        Dim Url As String
-        Url = "http://www.author.example/"
-
-        Process.Start(Url)
+        Process.Start("http://www.author.example/")
 
     End Sub
 End Class
