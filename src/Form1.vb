@@ -28,7 +28,7 @@ Public Class Form1
         Form3.BackColor = Color.White
     End Sub
 
-    Private Sub MnuMenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MnuMenuToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         MsgBox("Иван Петров - contact@author.example" + vbNewLine + "www.author.example", MsgBoxStyle.Information, "Тестер за екран")
         ' From here on, runtime errors such as a failed link launch are skipped.
         On Error Resume Next

@@ -122,7 +122,7 @@ Public Class ScreenTesterTests
     Public Sub AboutShowsTheAuthorAndSkipsAFailedLinkLaunch()
         Using main = ShowForm1()
             Dim title = Answer("OK")
-            main.MnuMenuToolStripMenuItem.PerformClick()
+            main.AboutToolStripMenuItem.PerformClick()
             Assert.Equal("Тестер за екран", title())
         End Using
     End Sub
